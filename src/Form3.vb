@@ -42,6 +42,7 @@ Partial Public Class Form3
         PictureBox1.Left = 5
         PictureBox1.Top = 5
         PictureBox1.Image = New Bitmap(BinStream)
+        PictureBox1.Size = PictureBox1.Image.Size
         b.Close()
         fi.Close()
         ' A 200x144 image gives a 210x159 client area: a 5-pixel margin left and right, 5 on top,
