@@ -38,13 +38,13 @@ Partial Public Class Form3
         ' closed below. CInt throws for files over 2 GB.
         data = CType(b.ReadBytes(CInt(fi.Length)), Byte())
         BinStream.Write(data, 0, CInt(fi.Length))
+        b.Close()
+        fi.Close()
 
         PictureBox1.Left = 5
         PictureBox1.Top = 5
         PictureBox1.Image = New Bitmap(BinStream)
         PictureBox1.Size = PictureBox1.Image.Size
-        b.Close()
-        fi.Close()
         ' A 200x144 image gives a 210x159 client area: a 5-pixel margin left and right, 5 on top,
         ' 10 below.
         g.Width = PictureBox1.Image.Width + 10
