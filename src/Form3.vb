@@ -44,9 +44,9 @@ Partial Public Class Form3
         PictureBox1.Left = 5
         PictureBox1.Top = 5
         PictureBox1.Image = New Bitmap(BinStream)
-        PictureBox1.Size = PictureBox1.Image.Size
-        ' A 200x144 image gives a 210x159 client area: a 5-pixel margin left and right, 5 on top,
-        ' 10 below.
+        PictureBox1.ClientSize = PictureBox1.Image.Size
+        ' A 200x144 image gives a 210x159 client area; PictureBox1 stands 5 pixels from the left and
+        ' top and shows the image inside its border at its own size.
         g.Width = PictureBox1.Image.Width + 10
         g.Height = PictureBox1.Image.Height + 15
         Me.ClientSize = g

@@ -15,7 +15,8 @@ Public Class Form3Tests
             window.Show()
             Dim box = CType(window.Controls("PictureBox1"), PictureBox)
             Assert.Equal(New Size(120, 80), box.Image.Size)
-            Assert.Equal(New Rectangle(5, 5, 120, 80), box.Bounds)
+            Assert.Equal(New Point(5, 5), box.Location)
+            Assert.Equal(New Size(120, 80), box.ClientSize)
             Assert.Equal(New Size(130, 95), window.ClientSize)
         End Using
         IO.File.Delete(file)
