@@ -36,7 +36,7 @@ Partial Public Class Form3
         b = New BinaryReader(fi)
         ' Whole file is copied into memory so the Bitmap reads from BinStream, not fi, which is
         ' closed below. CInt throws for files over 2 GB.
-        data = CType(b.ReadBytes(CInt(fi.Length)), Byte())
+        data = b.ReadBytes(CInt(fi.Length))
         BinStream.Write(data, 0, CInt(fi.Length))
         b.Close()
         fi.Close()
