@@ -30,7 +30,6 @@ Partial Public Class Form3
 
         Dim b As BinaryReader
         Dim data() As Byte
-        Dim g As Size
         Dim fi As FileStream = New FileStream(FileName, FileMode.Open, FileAccess.Read)
         Dim BinStream As MemoryStream = New MemoryStream
         b = New BinaryReader(fi)
@@ -47,8 +46,6 @@ Partial Public Class Form3
         PictureBox1.ClientSize = PictureBox1.Image.Size
         ' A 200x144 image gives a 210x159 client area; PictureBox1 stands 5 pixels from the left and
         ' top and shows the image inside its border at its own size.
-        g.Width = PictureBox1.Image.Width + 10
-        g.Height = PictureBox1.Image.Height + 15
-        Me.ClientSize = g
+        Me.ClientSize = New Size(PictureBox1.Image.Width + 10, PictureBox1.Image.Height + 15)
     End Sub
 End Class
